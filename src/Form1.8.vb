@@ -102,8 +102,8 @@ Partial Public Class Form1
                     Dim tmp_port As Integer
 
                     Try
-                        tmp_ip = System.Net.IPAddress.Parse(Left(Me.search_text.Text, InStr(search_text.Text, ":") - 1))
-                        tmp_port = CInt(Right(search_text.Text, Len(Me.search_text.Text) - InStr(search_text.Text, ":")))
+                        tmp_ip = System.Net.IPAddress.Parse(Microsoft.VisualBasic.Left(Me.search_text.Text, InStr(search_text.Text, ":") - 1))
+                        tmp_port = CInt(Microsoft.VisualBasic.Right(search_text.Text, Len(Me.search_text.Text) - InStr(search_text.Text, ":")))
 
                     Catch
                         main_panel.Enabled = False
