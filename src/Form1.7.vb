@@ -301,7 +301,7 @@ Partial Public Class Form1
     Private Sub launch(ByVal ipp As String)
 
         Dim bf2_ip As String = Microsoft.VisualBasic.Left(ipp, InStr(ipp, ":") - 1)
-        Dim bf2_port As String = Microsoft.VisualBasic.Right(ipp, Len(ipp) - InStr(ipp, ":"))
+        Dim bf2_port As String = Microsoft.VisualBasic.Right(ipp, Len(ipp) - InStrRev(ipp, ":"))
         Dim bf2_serverpass As String = Me.server_password.Text
         Me.server_password.Text = ""
 
