@@ -57,6 +57,20 @@ Public Class App
         Return found
     End Function
 
+    Public Function SearchByName(ByVal name As String) As String()
+        [Set]("selected_search.Text", "Search By Name")
+        [Set]("search_text.Text", name)
+        Return Search()
+    End Function
+
+    Public Sub ConnectTo(ByVal address As String)
+        [Set]("bf2_username.Text", "bob")
+        [Set]("bf2_password.Text", "pw")
+        [Set]("selected_search.Text", "Connect To")
+        [Set]("search_text.Text", address)
+        [Do]("begin_button.OnClick")
+    End Sub
+
     Public Function HasExited() As Boolean
         Return child.WaitForExit(10000)
     End Function

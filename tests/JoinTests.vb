@@ -26,24 +26,10 @@ Public Class JoinTests
         Return line
     End Function
 
-    Private Shared Sub ConnectTo(ByVal app As App, ByVal address As String)
-        app.Set("bf2_username.Text", "bob")
-        app.Set("bf2_password.Text", "pw")
-        app.Set("selected_search.Text", "Connect To")
-        app.Set("search_text.Text", address)
-        app.Do("begin_button.OnClick")
-    End Sub
-
-    Private Shared Sub FindByName(ByVal app As App, ByVal name As String)
-        app.Set("selected_search.Text", "Search By Name")
-        app.Set("search_text.Text", name)
-        app.Search()
-    End Sub
-
     <Fact>
     Public Sub ConnectToWithBadTextGivesInvalidServerEntered()
         Using app As App = Start()
-            ConnectTo(app, "not an address")
+            app.ConnectTo("not an address")
             Assert.Equal("invalid_server_entered", app.Get("dialog_reason"))
             Assert.Equal("Invalid Server Entered", app.Get("dialog_title.Text"))
             app.Do("mb_button_2.OnClick")
@@ -61,7 +47,7 @@ Public Class JoinTests
     <Fact>
     Public Sub ConnectToAnAddressMayAskForAPasswordAndLaunches()
         Using app As App = Start()
-            ConnectTo(app, "127.0.0.1:16567")
+            app.ConnectTo("127.0.0.1:16567")
             Assert.Equal("True", app.Get("pw_panel.Visible"))
             Assert.Equal("Password May Be Required", app.Get("password_title.Text"))
             Assert.StartsWith("If the server you are joining requires", app.Get("password_panel_text.Text"))
@@ -79,7 +65,7 @@ Public Class JoinTests
     <Fact>
     Public Sub APasswordedServerAsksFirstAndLaunchesWithThePassword()
         Using app As App = Start()
-            FindByName(app, "Private Perch")
+            app.SearchByName("Private Perch")
             Assert.Equal("1", app.Get("si_password_pb.Tag"))
             app.Do("launch_server.OnClick")
             Assert.Equal("True", app.Get("pw_panel.Visible"))
@@ -103,7 +89,7 @@ Public Class JoinTests
     Public Sub AnOpenServerLaunchesAtOnceWithTheLaunchParameters()
         Using app As App = Start()
             app.Set("bf2_paramaters.Text", "  +fullscreen 0  ")
-            FindByName(app, "Karkand Rush")
+            app.SearchByName("Karkand Rush")
             app.Do("launch_server.OnClick")
             Assert.Equal("False", app.Get("pw_panel.Visible"))
             Assert.Equal("+modPath mods/bf2 +username bob +playerPassword pw +joinServer 127.0.0.1 +password +port 16567 +fullscreen 0", Launched())
@@ -124,7 +110,7 @@ Public Class JoinTests
             Assert.Equal(app.Get("images.Images.0"), app.Get("close_on_launch.Image"))
             app.Do("close_on_launch.OnClick")
             Assert.Equal(app.Get("images.Images.1"), app.Get("close_on_launch.Image"))
-            ConnectTo(app, "127.0.0.1:16567")
+            app.ConnectTo("127.0.0.1:16567")
             app.Do("pw_ok.OnClick")
             Assert.True(app.HasExited())
             Assert.Contains("+joinServer 127.0.0.1", Launched())
@@ -136,7 +122,7 @@ Public Class JoinTests
         Dim broken As String = StandIns.NewFolder()
         File.WriteAllText(Path.Combine(broken, "bf2.exe"), "not a program")
         Using app As New App(standIns, broken & "/bf2.exe")
-            FindByName(app, "Karkand Rush")
+            app.SearchByName("Karkand Rush")
             app.Do("launch_server.OnClick")
             Assert.Equal("launch_bf2_failed", app.Get("dialog_reason"))
             Assert.Equal("False", app.Get("server_found_panel.Enabled"))
@@ -144,7 +130,7 @@ Public Class JoinTests
             Assert.Equal("False", app.Get("dialog_panel.Visible"))
             Assert.Equal("True", app.Get("server_found_panel.Enabled"))
             app.Do("sf_close.OnClick")
-            ConnectTo(app, "127.0.0.1:16567")
+            app.ConnectTo("127.0.0.1:16567")
             app.Do("pw_ok.OnClick")
             Assert.Equal("launch_bf2_failed", app.Get("dialog_reason"))
             Assert.Equal("False", app.Get("main_panel.Enabled"))
