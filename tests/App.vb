@@ -19,6 +19,11 @@ Public Class App
         child = Process.Start(start)
     End Sub
 
+    ''' <summary>Starts the program on the stand-in game folder.</summary>
+    Public Shared Function OnGame(ByVal standIns As StandIns, Optional ByVal notice As String = "None") As App
+        Return New App(standIns, standIns.Game & "/bf2.exe", notice)
+    End Function
+
     Public Function [Get](ByVal path As String) As String
         Return Send("get " & path)
     End Function

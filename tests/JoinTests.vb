@@ -10,10 +10,6 @@ Public Class JoinTests
         File.Delete(Path.Combine(standIns.Game, "bf2.log"))
     End Sub
 
-    Private Function Start(Optional ByVal notice As String = "None") As App
-        Return New App(standIns, standIns.Game & "/bf2.exe", notice)
-    End Function
-
     ''' <summary>Waits for the bf2.exe stand-in to record its start, and returns the command line.</summary>
     Private Function Launched() As String
         Dim log As String = Path.Combine(standIns.Game, "bf2.log")
@@ -28,7 +24,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub ConnectToWithBadTextGivesInvalidServerEntered()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.ConnectTo("not an address")
             Assert.Equal("invalid_server_entered", app.Get("dialog_reason"))
             Assert.Equal("Invalid Server Entered", app.Get("dialog_title.Text"))
@@ -46,7 +42,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub ConnectToAnAddressMayAskForAPasswordAndLaunches()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.ConnectTo("127.0.0.1:16567")
             Assert.Equal("True", app.Get("pw_panel.Visible"))
             Assert.Equal("Password May Be Required", app.Get("password_title.Text"))
@@ -64,7 +60,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub APasswordedServerAsksFirstAndLaunchesWithThePassword()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.SearchByName("Private Perch")
             Assert.Equal("1", app.Get("si_password_pb.Tag"))
             app.Do("launch_server.OnClick")
@@ -87,7 +83,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub AnOpenServerLaunchesAtOnceWithTheLaunchParameters()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Set("bf2_paramaters.Text", "  +fullscreen 0  ")
             app.SearchByName("Karkand Rush")
             app.Do("launch_server.OnClick")
@@ -102,7 +98,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub CloseOnLaunchExitsAfterTheStart()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do("close_on_launch.OnClick")
             Assert.Equal("y", app.Get("close_on_launch.Tag"))
             app.Do("close_on_launch.OnClick")
@@ -141,7 +137,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub AStartUpDialogQuits()
-        Using app As App = Start("Break" & vbLf & "Closed")
+        Using app As App = App.OnGame(standIns, "Break" & vbLf & "Closed")
             app.Do("mb_button_1.OnClick")
             Assert.True(app.HasExited())
         End Using
@@ -160,7 +156,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub TheUpdateDialogsHelpClosesBackToItAndQuitQuits()
-        Using app As App = Start("Update" & vbLf & "Version 1.1 is out")
+        Using app As App = App.OnGame(standIns, "Update" & vbLf & "Version 1.1 is out")
             app.Do("mb_button_3.OnClick")
             Assert.Equal("Help: Update Available", app.Get("help_title.Text"))
             app.Do("help_panel_close.OnClick")
@@ -174,7 +170,7 @@ Public Class JoinTests
     <Fact>
     Public Sub TheUpdatesOkFetchesTheLinkAndOpensOnlyAWebAddress()
         File.WriteAllText(Path.Combine(standIns.Www, "runchecks", "latestversion.txt"), "not a link")
-        Using app As App = Start("Update" & vbLf & "Version 1.1 is out")
+        Using app As App = App.OnGame(standIns, "Update" & vbLf & "Version 1.1 is out")
             app.Do("mb3_button_1.OnClick")
             Assert.True(app.HasExited())
         End Using
@@ -182,7 +178,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub ClosingTheMessageOfTheDayEnablesTheMainPanel()
-        Using app As App = Start("MOTD" & vbLf & "Hello")
+        Using app As App = App.OnGame(standIns, "MOTD" & vbLf & "Hello")
             app.Do("help_panel_close.OnClick")
             Assert.Equal("False", app.Get("help_panel.Visible"))
             Assert.Equal("True", app.Get("main_panel.Enabled"))
@@ -191,7 +187,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub TheCloseButtonExits()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do("close_app.OnClick")
             Assert.True(app.HasExited())
         End Using
@@ -199,7 +195,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub MinimisingClosesTheListAndTheNextActivationRepaints()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do("select_mod.OnClick")
             app.Do("min_app.OnClick")
             Assert.Equal("False", app.Get("combo_panel.Visible"))
@@ -213,7 +209,7 @@ Public Class JoinTests
 
     <Fact>
     Public Sub DraggingTheMenuBarMovesTheWindow()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do("menu_bar.OnMouseDown", "10 5")
             app.Do("menu_bar.OnMouseMove", "10 5")
             Dim mouse As Match = Regex.Match(app.Get("MousePosition"), "X=(-?\d+),Y=(-?\d+)")

@@ -7,17 +7,13 @@ Public Class SearchTests
         Me.standIns = standIns
     End Sub
 
-    Private Function Start() As App
-        Return New App(standIns, standIns.Game & "/bf2.exe")
-    End Function
-
     Private Shared Function Servers(ParamArray ByVal ports() As Integer) As String()
         Return Array.ConvertAll(ports, Function(port) "127.0.0.1:" & port)
     End Function
 
     <Fact>
     Public Sub TheModPickerListsTheGamesModsAndChoosingOneResetsTheMap()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do("select_mod.OnClick")
             Assert.Equal("True", app.Get("combo_panel.Visible"))
             Dim mods() As String = {app.Get("option_1.Text"), app.Get("option_2.Text")}
@@ -38,7 +34,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub TheMapPickerNamesTheMapsAndPagesOverMoreThanEight()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do("select_map.OnClick")
             Dim items As New List(Of String)
             For i As Integer = 0 To 10
@@ -65,7 +61,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub TheSearchTypeShowsOrHidesTheSearchText()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do("select_search.OnClick")
             Assert.Equal("Search By Name", app.Get("option_2.Text"))
             Assert.Equal("Connect To", app.Get("option_3.Text"))
@@ -82,7 +78,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub TheTrackBarsSetTheCountsThatTheSearchSends()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Set("numplayers_tb.Value", "10")
             app.Do("numplayers_tb.OnScroll")
             Assert.Equal("10", app.Get("min_players.Text"))
@@ -103,7 +99,7 @@ Public Class SearchTests
     <InlineData("voip_p", "29900 29902", "29901 29905")>
     <InlineData("unlocks_p", "29900", "29901 29902 29905")>
     Public Sub ATogglesThreeStatesFilterTheSearch(ByVal toggle As String, ByVal withFlag As String, ByVal withoutFlag As String)
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do(toggle & ".OnClick")
             Assert.Equal("t", app.Get(toggle & ".Tag"))
             Assert.Equal(app.Get("images.Images.1"), app.Get(toggle & ".Image"))
@@ -122,7 +118,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub TheModMapAndSizeNarrowTheSearch()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Do("select_map_size.OnClick")
             app.Do("option_4.OnClick")
             Assert.Equal("64", app.Get("map_size.Text"))
@@ -144,7 +140,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub SearchUsingFiltersShowsTheFirstServerThatAnswers()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             Assert.Equal(Servers(29900, 29901, 29902, 29905), app.Search())
             Assert.Equal("True", app.Get("server_found_panel.Visible"))
             Assert.Equal("False", app.Get("main_panel.Visible"))
@@ -155,7 +151,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub SearchByNameFillsTheServerPanel()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             Assert.Equal(Servers(29900), app.SearchByName("karkand rush"))
             Assert.Equal("Karkand Rush 24/7", app.Get("si_name.Text"))
             Assert.Equal("Strike At Karkand", app.Get("map_name.Text"))
@@ -182,7 +178,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub NextStepsOnPastASilentServerAndIsDisabledOnTheLast()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             Assert.Equal(Servers(29900, 29903, 29905), app.SearchByName("Karkand"))
             Assert.Equal("1 of 3", app.Get("found_number.Text"))
             Assert.Equal("True", app.Get("next_server.Enabled"))
@@ -195,7 +191,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub AListOfOnlySilentServersShowsNone()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             Assert.Equal(Servers(29905), app.SearchByName("Gone Quiet"))
             Assert.Equal("False", app.Get("server_found_panel.Visible"))
             Assert.Equal("True", app.Get("main_panel.Enabled"))
@@ -204,7 +200,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub AnEmptyListGivesNoServers()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             Assert.Empty(app.SearchByName("No Such Server"))
             Assert.Equal("no_servers", app.Get("dialog_reason"))
             Assert.Equal("No Servers Found", app.Get("dialog_title.Text"))
@@ -216,7 +212,7 @@ Public Class SearchTests
 
     <Fact>
     Public Sub AnEmptyUsernameOrPasswordGivesNuopm()
-        Using app As App = Start()
+        Using app As App = App.OnGame(standIns)
             app.Set("bf2_password.Text", "pw")
             app.Do("begin_button.OnClick")
             Assert.Equal("nuopm", app.Get("dialog_reason"))

@@ -11,7 +11,7 @@ Public Class StartupTests
 
     <Fact>
     Public Sub NoneLeavesTheMainPanelEnabled()
-        Using app As New App(standIns, standIns.Game & "/bf2.exe")
+        Using app As App = App.OnGame(standIns)
             Assert.Equal("True", app.Get("main_panel.Enabled"))
             Assert.Equal("False", app.Get("dialog_panel.Visible"))
             Assert.Equal("bf2", app.Get("selected_mod.Text"))
@@ -23,7 +23,7 @@ Public Class StartupTests
     <InlineData("Update", "dialog3_panel", "dialog3_text", "update")>
     <InlineData("MOTD", "help_panel", "help_panel_text", "motd")>
     Public Sub ANoticeShowsTheServersText(ByVal status As String, ByVal panel As String, ByVal text As String, ByVal reason As String)
-        Using app As New App(standIns, standIns.Game & "/bf2.exe", status & vbCrLf & "Back at noon")
+        Using app As App = App.OnGame(standIns, status & vbCrLf & "Back at noon")
             Assert.Equal("False", app.Get("main_panel.Enabled"))
             Assert.Equal("True", app.Get(panel & ".Visible"))
             Assert.Equal("Back at noon", app.Get(text & ".Text"))
@@ -33,7 +33,7 @@ Public Class StartupTests
 
     <Fact>
     Public Sub NoAnswerFromTheHomepageGivesFailed()
-        Using app As New App(standIns, standIns.Game & "/bf2.exe", Nothing)
+        Using app As App = App.OnGame(standIns, Nothing)
             Assert.Equal("failed", app.Get("dialog_reason"))
             Assert.Equal("Validation Failed", app.Get("dialog_title.Text"))
             Assert.Equal("False", app.Get("main_panel.Enabled"))
@@ -52,7 +52,7 @@ Public Class StartupTests
     Public Sub NoGslistExeGivesGs()
         File.Move(StandIns.Here & "gslist.exe", StandIns.Here & "gslist.off")
         Try
-            Using app As New App(standIns, standIns.Game & "/bf2.exe")
+            Using app As App = App.OnGame(standIns)
                 Assert.Equal("gs", app.Get("dialog_reason"))
                 Assert.Equal("Gslist.exe Not Found", app.Get("dialog3_title.Text"))
             End Using

@@ -12,6 +12,7 @@ Module Homepage
                 Try
                     Serve(client.GetStream(), args(0))
                 Catch ex As Exception
+                    ' A connection that breaks off, or sends no request, is dropped; the server goes on.
                 End Try
             End Using
         Loop
