@@ -218,13 +218,20 @@ checks_done:
     End Sub
 
     Private Sub get_masters()
-        main_panel.Enabled = False
+        ' This runs on the Scanner thread, so the form's controls are changed through Invoke on
+        ' their own thread.
+        Me.Invoke(Sub() main_panel.Enabled = False)
         Dim active_server As String
         Dim gsc As Integer
         ChDir(application_path)
         ' Wait = True blocks until gslist exits, so battlefield2.gsl is complete before it is
         ' read.
         Microsoft.VisualBasic.Shell(application_path & "gslist.exe" & query_string, vbHide, True)
+        ' A gslist that fails writes no list, which counts as an empty one.
+        If File.Exists(application_path & "battlefield2.gsl") = False Then
+            servers_array = New String() {}
+            GoTo list_read
+        End If
         Dim tempfile As StreamReader = New StreamReader(application_path & "battlefield2.gsl")
 
         ' The first pass only counts lines. The final read that returns Nothing is counted too, so
@@ -255,21 +262,24 @@ checks_done:
             gsc = gsc + 1
         Loop
         tempfile.Close()
+list_read:
         ' An empty list shows the "no_servers" dialog instead of the server panel.
-        If servers_array.Length = 0 Then
-            main_panel.Enabled = False
-            dialog_panel.Visible = True
-            dialog_reason = "no_servers"
-            mb_button_1.Text = "Close"
-            mb_button_2.Text = "Help"
-            get_dialog_message()
+        Me.Invoke(Sub()
+                      If servers_array.Length = 0 Then
+                          main_panel.Enabled = False
+                          dialog_panel.Visible = True
+                          dialog_reason = "no_servers"
+                          mb_button_1.Text = "Close"
+                          mb_button_2.Text = "Help"
+                          get_dialog_message()
 
-            Exit Sub
-        Else
-            next_server.Enabled = True
-            server_array_position = 0
-            step_through_servers()
-        End If
+                          Exit Sub
+                      Else
+                          next_server.Enabled = True
+                          server_array_position = 0
+                          step_through_servers()
+                      End If
+                  End Sub)
     End Sub
     ''' <summary>
     ''' Starts at server_array_position and queries entries in turn. It stops at the first server

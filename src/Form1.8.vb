@@ -273,10 +273,10 @@ Partial Public Class Form1
 
     Sub ActivateRepaint()
         ' The wait runs on its own thread so the Activated handler returns at once. The Enabled
-        ' toggle then follows after 250 ms.
+        ' toggle then follows after 250 ms, on the form's own thread.
         Thread.Sleep(250)
-        Me.Enabled = False
-        Me.Enabled = True
+        Me.Invoke(Sub() Me.Enabled = False)
+        Me.Invoke(Sub() Me.Enabled = True)
     End Sub
 
     ''' <summary>

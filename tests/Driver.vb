@@ -18,6 +18,8 @@ Module Driver
 
     <STAThread()>
     Sub Main()
+        ' As under a debugger, a control touched off its window's thread throws.
+        Control.CheckForIllegalCrossThreadCalls = True
         ' The window takes commands once its message loop first goes idle, after it has loaded.
         AddHandler Application.Idle, Sub() If window Is Nothing Then window = Application.OpenForms(0)
         Dim commands As New Thread(AddressOf Serve) With {.IsBackground = True}

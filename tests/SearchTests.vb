@@ -207,6 +207,16 @@ Public Class SearchTests
             app.Do("mb_button_1.OnClick")
             Assert.Equal("False", app.Get("dialog_panel.Visible"))
             Assert.Equal("True", app.Get("main_panel.Enabled"))
+            ' A gslist.exe that fails writes no list.
+            File.Move(StandIns.Here & "servers.txt", StandIns.Here & "servers.off")
+            Try
+                File.Delete(StandIns.Here & "battlefield2.gsl")
+                app.Do("begin_button.OnClick")
+                Assert.Equal("True", app.WaitFor("dialog_panel.Visible", "True"))
+                Assert.False(File.Exists(StandIns.Here & "battlefield2.gsl"))
+            Finally
+                File.Move(StandIns.Here & "servers.off", StandIns.Here & "servers.txt")
+            End Try
         End Using
     End Sub
 
