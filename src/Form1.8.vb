@@ -89,8 +89,8 @@ Partial Public Class Form1
                     query_string = " -N battlefield2 -o 1 -f ""("
                     ' The whole filter sits inside double quotes on the command line, so double
                     ' quotes are stripped from the typed name to keep it from ending that argument
-                    ' early.
-                    query_string = query_string & "hostname LIKE '%" & Replace(Me.search_text.Text, """", "") & "%'"
+                    ' early, and an apostrophe is doubled to stay inside the quoted literal.
+                    query_string = query_string & "hostname LIKE '%" & Replace(Replace(Me.search_text.Text, """", ""), "'", "''") & "%'"
                     query_string = query_string & ")"""
 
 

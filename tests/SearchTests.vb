@@ -173,6 +173,9 @@ Public Class SearchTests
             Assert.Equal("1.12", app.Get("si_version.Text"))
             Assert.Equal("Linux", app.Get("si_os.Text"))
             Assert.Equal(app.Get("images.Images.2"), app.Get("si_ranked_pb.Image"))
+            app.Do("sf_close.OnClick")
+            Assert.Equal(Servers(29902), app.SearchByName("Pete's"))
+            Assert.Equal("Pete's Private Perch", app.Get("si_name.Text"))
         End Using
     End Sub
 
