@@ -404,7 +404,11 @@ Partial Public Class Form1
                 Case "update", "gs"
 
                 Case "launch_bf2_failed"
-
+                    If main_panel.Visible = True Then
+                        main_panel.Enabled = True
+                    Else
+                        server_found_panel.Enabled = True
+                    End If
             End Select
         End If
         help_panel.Visible = False

@@ -132,6 +132,12 @@ Public Class JoinTests
             Assert.Equal("False", app.Get("main_panel.Enabled"))
             app.Do("mb_button_1.OnClick")
             Assert.Equal("True", app.Get("main_panel.Enabled"))
+            app.Do("begin_button.OnClick")
+            app.Do("pw_ok.OnClick")
+            app.Do("mb_button_2.OnClick")
+            Assert.Equal("Help: Battlefield 2 Launch Failed", app.Get("help_title.Text"))
+            app.Do("help_panel_close.OnClick")
+            Assert.Equal("True", app.Get("main_panel.Enabled"))
         End Using
     End Sub
 
