@@ -120,7 +120,7 @@ Partial Public Class Form1
         Try
             Dim reggie As RegistryKey
             reggie = Registry.LocalMachine
-            reggie = reggie.OpenSubKey("SOFTWARE\\Electronic Arts\\EA Games\\Battlefield 2", True)
+            reggie = reggie.OpenSubKey("SOFTWARE\\Electronic Arts\\EA Games\\Battlefield 2")
             bf2_path = reggie.GetValue("InstallDir")
         Catch
         End Try
