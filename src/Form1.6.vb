@@ -32,7 +32,7 @@ Partial Public Class Form1
         Dim current_version As String = "1.0"
 
         Dim toget_request As HttpWebRequest
-        Dim toget_response As HttpWebResponse
+        Dim toget_response As HttpWebResponse = Nothing
         Dim toget_stream As Object
         Dim statu As String
 
@@ -104,6 +104,8 @@ Partial Public Class Form1
             mb_button_2.Text = "Help"
             get_dialog_message()
             GoTo checks_done
+        Finally
+            If Not toget_response Is Nothing Then toget_response.Close()
         End Try
         Try
             If Command() <> "" Then
@@ -295,6 +297,7 @@ list_read:
         Dim active_server As String
         Dim begin_time, end_time As Long
         Dim ping_ms As String
+        Dim baba As Socket = Nothing
 #End Region
         Do
             Try
@@ -314,7 +317,7 @@ list_read:
                 Dim tempo_end As EndPoint
                 target_sever = New IPEndPoint(server_IP, server_port)
                 tempo_end = target_sever
-                Dim baba As New Socket(localEndPoint.Address.AddressFamily, SocketType.Dgram, ProtocolType.Udp)
+                baba = New Socket(localEndPoint.Address.AddressFamily, SocketType.Dgram, ProtocolType.Udp)
                 baba.Bind(localEndPoint)
                 ' ReceiveFrom throws after 1000 ms with no reply, and the catch below skips that
                 ' server.
@@ -323,8 +326,8 @@ list_read:
                 Dim send_buffer() As Byte = {92, 115, 116, 97, 116, 117, 115, 92}
                 datagram = send_buffer
 
-                ' Ticks are 100 ns units. At 403, dividing by 10000 gives milliseconds, and the
-                ' fraction is cut off: 523,400 ticks become 52.34 and then "52".
+                ' Ticks are 100 ns units. At 403, whole division by 10000 gives milliseconds, and
+                ' the fraction is cut off: 523,400 ticks become "52".
                 begin_time = Now.Ticks
                 baba.SendTo(datagram, tempo_end)
 
@@ -412,7 +415,7 @@ list_read:
                 End Try
 
                 si_gameport.Text = si_result_array(26)
-                ping_ms = CStr((end_time - begin_time) / 10000)
+                ping_ms = CStr((end_time - begin_time) \ 10000)
                 If InStr(ping_ms, ".") > 0 Then
                     ping_ms = Microsoft.VisualBasic.Left(ping_ms, InStr(ping_ms, ".") - 1)
                 End If
@@ -485,7 +488,9 @@ list_read:
                 Exit Do
 
             Catch
-                ' Skips the failed server. If none remain, the search panel is re-enabled.
+                ' Skips the failed server, closing its socket. If none remain, the search panel is
+                ' re-enabled.
+                If Not baba Is Nothing Then baba.Close()
                 server_array_position = server_array_position + 1
                 If server_array_position >= servers_array.Length Then
                     main_panel.Enabled = True

@@ -373,6 +373,7 @@ Partial Public Class Form1
                 Dim resp As System.Net.HttpWebResponse = req.GetResponse()
                 Dim sr As Object = New StreamReader(resp.GetResponseStream(), System.Text.Encoding.Default)
                 Dim latest_location As String = sr.readline
+                resp.Close()
                 Dim latest_uri As Uri = Nothing
                 Try
                     latest_uri = New Uri(latest_location)

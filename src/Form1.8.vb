@@ -178,6 +178,7 @@ Partial Public Class Form1
                 ' Only the first line of the downloaded file is used as the update link, and
                 ' nothing is opened unless get_web_link accepts it.
                 Dim update_link As Uri = get_web_link(st.readline)
+                wrs.Close()
                 If Not update_link Is Nothing Then
                     Process.Start(update_link.AbsoluteUri)
                 End If
