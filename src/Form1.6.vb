@@ -326,8 +326,8 @@ list_read:
                 Dim send_buffer() As Byte = {92, 115, 116, 97, 116, 117, 115, 92}
                 datagram = send_buffer
 
-                ' Ticks are 100 ns units. At 403, whole division by 10000 gives milliseconds, and
-                ' the fraction is cut off: 523,400 ticks become "52".
+                ' Ticks are 100 ns units. At 403, dividing by 10000 gives milliseconds, and the
+                ' fraction is cut off: 523,400 ticks become 52.34 and then "52".
                 begin_time = Now.Ticks
                 baba.SendTo(datagram, tempo_end)
 
@@ -415,7 +415,7 @@ list_read:
                 End Try
 
                 si_gameport.Text = si_result_array(26)
-                ping_ms = CStr((end_time - begin_time) \ 10000)
+                ping_ms = ((end_time - begin_time) / 10000).ToString(Globalization.CultureInfo.InvariantCulture)
                 If InStr(ping_ms, ".") > 0 Then
                     ping_ms = Microsoft.VisualBasic.Left(ping_ms, InStr(ping_ms, ".") - 1)
                 End If

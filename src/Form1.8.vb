@@ -405,11 +405,7 @@ Partial Public Class Form1
                 Case "update", "gs"
 
                 Case "launch_bf2_failed"
-                    If main_panel.Visible = True Then
-                        main_panel.Enabled = True
-                    Else
-                        server_found_panel.Enabled = True
-                    End If
+                    mb_button_1_Click(sender, e)
             End Select
         End If
         help_panel.Visible = False
