@@ -3,7 +3,6 @@ Imports System.Text
 Imports System.Net
 Imports System.IO.File
 Imports System.Xml.Serialization
-Imports System.Web.HttpUtility
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports System.Web.Mail
 Imports System.IO
 Imports System.Data.SqlClient
 Imports System.Management
@@ -6,11 +5,9 @@ Imports Microsoft.Win32
 Imports System.Threading
 Imports System.Net
 Imports System.Diagnostics
-Imports System.Web.HttpUtility
 Imports System.Runtime.InteropServices
 Imports System.Text
 Imports System.Net.Sockets
-Imports BBLite.Socket
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
