@@ -291,7 +291,7 @@ Partial Public Class Form1
     ''' This fills text only for the panels that are currently Visible, so callers must show the
     ''' target panel and set dialog_reason before calling it.
     ''' </summary>
-    Function get_dialog_message()
+    Sub get_dialog_message()
         If pw_panel.Visible = True Then
             If password_title.Text = "Password May Be Required" Then
                 password_panel_text.Text = "If the server you are joining requires a password enter it now. Click OK to join the server or cancel to return to the browser."
@@ -383,7 +383,7 @@ Partial Public Class Form1
         End If
 
 
-    End Function
+    End Sub
 
     Private Sub help_panel_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles help_panel_close.Click
         ' A Tag of "t" means help was opened over the password panel. It is brought back and the
