@@ -15,13 +15,12 @@ Partial Public Class Form1
             Return renderBmp
         End Get
         Set(ByVal Value As System.Drawing.Image)
-            Dim im As Image = Value
-            ' Any assigned image is redrawn into a fixed 403x465 24-bit bitmap matching ClientSize
-            ' at 98. The getter returns that copy, not the original image.
+            ' Any assigned image is redrawn into a fixed 403x465 24-bit bitmap matching the
+            ' ClientSize that Form1_Load sets. The getter returns that copy, not the original image.
             renderBmp = New Bitmap(403, 465, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
             Dim g As Graphics
             g = Graphics.FromImage(renderBmp)
-            g.DrawImage(im, 0, 0, 403, 465)
+            g.DrawImage(Value, 0, 0, 403, 465)
             g.Dispose()
         End Set
     End Property
@@ -31,10 +30,10 @@ Partial Public Class Form1
         ' fetched.
         Dim current_version As String = "1.0"
 
-        Dim toget_request As HttpWebRequest
-        Dim toget_response As HttpWebResponse = Nothing
-        Dim toget_stream As Object
-        Dim statu As String
+        Dim notice_request As HttpWebRequest
+        Dim notice_response As HttpWebResponse = Nothing
+        Dim notice_stream As Object
+        Dim status As String
 
         main_panel.Visible = True
         server_found_panel.Visible = False
@@ -56,40 +55,40 @@ Partial Public Class Form1
         help_panel.Visible = False
 
         'check for stuff
-        toget_request = WebRequest.Create("http://www.updates.example//runchecks//bb-lite-" & current_version & ".txt")
-        toget_request.KeepAlive = False
+        notice_request = WebRequest.Create("http://www.updates.example//runchecks//bb-lite-" & current_version & ".txt")
+        notice_request.KeepAlive = False
         Try
 
-            toget_response = toget_request.GetResponse
-            toget_stream = New System.IO.StreamReader(toget_response.GetResponseStream, System.Text.Encoding.Default)
-            statu = toget_stream.readline
+            notice_response = notice_request.GetResponse
+            notice_stream = New System.IO.StreamReader(notice_response.GetResponseStream, System.Text.Encoding.Default)
+            status = notice_stream.readline
 
             ' The first line of the notice file is a status word, and the second line holds the
             ' text for Break, Update and MOTD. "MOTD" and unknown words fall through to the
             ' install checks, while Break and Update skip them.
-            If statu <> "None" Then
-                If statu = "Break" Then
+            If status <> "None" Then
+                If status = "Break" Then
                     main_panel.Enabled = False
                     dialog_panel.Visible = True
                     dialog_reason = "disabled"
                     mb_button_1.Text = "Quit"
                     mb_button_2.Text = "Help"
-                    dialog_text.Text = toget_stream.readline
+                    dialog_text.Text = notice_stream.readline
                     get_dialog_message()
                     ' Jumping past the install checks keeps a later "no_bf2" or "gs" dialog from
                     ' replacing this one.
                     GoTo checks_done
-                ElseIf statu = "Update" Then
-                    dialog3_text.Text = toget_stream.readline
+                ElseIf status = "Update" Then
+                    dialog3_text.Text = notice_stream.readline
                     main_panel.Enabled = False
                     dialog3_panel.Visible = True
                     dialog_reason = "update"
                     get_dialog_message()
                     GoTo checks_done
-                ElseIf statu = "MOTD" Then
+                ElseIf status = "MOTD" Then
                     main_panel.Enabled = False
                     help_panel.Visible = True
-                    help_panel_text.Text = toget_stream.readline
+                    help_panel_text.Text = notice_stream.readline
                     help_title.Text = "Message Of The Day"
                     dialog_reason = "motd"
                 End If
@@ -105,7 +104,7 @@ Partial Public Class Form1
             get_dialog_message()
             GoTo checks_done
         Finally
-            If Not toget_response Is Nothing Then toget_response.Close()
+            If Not notice_response Is Nothing Then notice_response.Close()
         End Try
         Try
             If Command() <> "" Then
@@ -120,17 +119,17 @@ Partial Public Class Form1
         ' The machine-wide key is read first and the per-user key second, so a per-user value
         ' wins. A missing key makes GetValue throw, which leaves bf2_path unchanged.
         Try
-            Dim reggie As RegistryKey
-            reggie = Registry.LocalMachine
-            reggie = reggie.OpenSubKey("SOFTWARE\\Electronic Arts\\EA Games\\Battlefield 2")
-            bf2_path = reggie.GetValue("InstallDir")
+            Dim install_key As RegistryKey
+            install_key = Registry.LocalMachine
+            install_key = install_key.OpenSubKey("SOFTWARE\\Electronic Arts\\EA Games\\Battlefield 2")
+            bf2_path = install_key.GetValue("InstallDir")
         Catch
         End Try
         Try
-            Dim reggie As RegistryKey
-            reggie = Registry.CurrentUser
-            reggie = reggie.OpenSubKey("SOFTWARE\\Electronic Arts\\EA Games\\Battlefield 2", True)
-            bf2_path = reggie.GetValue("InstallDir")
+            Dim install_key As RegistryKey
+            install_key = Registry.CurrentUser
+            install_key = install_key.OpenSubKey("SOFTWARE\\Electronic Arts\\EA Games\\Battlefield 2", True)
+            bf2_path = install_key.GetValue("InstallDir")
         Catch
         End Try
 path_found:
@@ -164,8 +163,8 @@ checks_done:
     End Sub
     Private Sub search_for_servers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         query_string = ""
-        ' The leading space matters because this string is appended directly after "gslist.exe" at
-        ' 256. Chr(34) wraps the whole filter so it is passed as one argument. With the defaults
+        ' The leading space matters because this string is appended directly after "gslist.exe" in
+        ' get_masters. Chr(34) wraps the whole filter so it is passed as one argument. With the defaults
         ' it becomes: -N battlefield2 -o 1 -f "((gamevariant = 'bf2') and (numplayers >=0) and
         ' ((maxplayers - reservedslots - numplayers) >= 0))" when both counts are 0.
         query_string = " -N battlefield2 -o 1 -f " & Chr(34) & "("
@@ -224,7 +223,7 @@ checks_done:
         ' their own thread.
         Me.Invoke(Sub() main_panel.Enabled = False)
         Dim active_server As String
-        Dim gsc As Integer
+        Dim line_count As Integer
         ChDir(application_path)
         ' Wait = True blocks until gslist exits, so battlefield2.gsl is complete before it is
         ' read.
@@ -237,31 +236,31 @@ checks_done:
         Dim tempfile As StreamReader = New StreamReader(application_path & "battlefield2.gsl")
 
         ' The first pass only counts lines. The final read that returns Nothing is counted too, so
-        ' gsc ends at line count plus one. For example, 3 lines leave gsc = 4, and ReDim (0 To 2)
-        ' then holds exactly 3 entries. An empty file gives (0 To -1), a zero-length array, which
-        ' the check at 283 handles.
-        gsc = 0
+        ' line_count ends one past the number of lines. For example, 3 lines leave line_count = 4,
+        ' and ReDim (0 To 2) then holds exactly 3 entries. An empty file gives (0 To -1), a
+        ' zero-length array, which the check after list_read handles.
+        line_count = 0
         Do
 
             active_server = tempfile.ReadLine
 
 
-            gsc = gsc + 1
+            line_count = line_count + 1
 
         Loop Until active_server Is Nothing
 
         tempfile.Close()
 
 
-        ReDim servers_array(0 To (gsc - 2))
-        gsc = 0
+        ReDim servers_array(0 To (line_count - 2))
+        line_count = 0
 
         tempfile = New StreamReader(application_path & "battlefield2.gsl")
-        Do While gsc < servers_array.Length
+        Do While line_count < servers_array.Length
             active_server = tempfile.ReadLine
-            servers_array(gsc) = active_server
+            servers_array(line_count) = active_server
 
-            gsc = gsc + 1
+            line_count = line_count + 1
         Loop
         tempfile.Close()
 list_read:
@@ -297,7 +296,7 @@ list_read:
         Dim active_server As String
         Dim begin_time, end_time As Long
         Dim ping_ms As String
-        Dim baba As Socket = Nothing
+        Dim query_socket As Socket = Nothing
 #End Region
         Do
             Try
@@ -313,34 +312,30 @@ list_read:
                 hostinfo = Dns.Resolve(Dns.GetHostName)
                 ' Port 0 lets the system choose a free local port.
                 localEndPoint = New IPEndPoint(hostinfo.AddressList(0), 0)
-                Dim target_sever As IPEndPoint
-                Dim tempo_end As EndPoint
-                target_sever = New IPEndPoint(server_IP, server_port)
-                tempo_end = target_sever
-                baba = New Socket(localEndPoint.Address.AddressFamily, SocketType.Dgram, ProtocolType.Udp)
-                baba.Bind(localEndPoint)
+                Dim target_server As IPEndPoint
+                target_server = New IPEndPoint(server_IP, server_port)
+                query_socket = New Socket(localEndPoint.Address.AddressFamily, SocketType.Dgram, ProtocolType.Udp)
+                query_socket.Bind(localEndPoint)
                 ' ReceiveFrom throws after 1000 ms with no reply, and the catch below skips that
                 ' server.
-                baba.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReceiveTimeout, 1000)
+                query_socket.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReceiveTimeout, 1000)
                 ' The fixed query datagram sent to every server.
-                Dim send_buffer() As Byte = {92, 115, 116, 97, 116, 117, 115, 92}
-                datagram = send_buffer
+                datagram = New Byte() {92, 115, 116, 97, 116, 117, 115, 92}
 
-                ' Ticks are 100 ns units. At 403, dividing by 10000 gives milliseconds, and the
-                ' fraction is cut off: 523,400 ticks become 52.34 and then "52".
+                ' Ticks are 100 ns units. Where ping_ms is set, dividing by 10000 gives
+                ' milliseconds, and the fraction is cut off: 523,400 ticks become 52.34 and then "52".
                 begin_time = Now.Ticks
-                baba.SendTo(datagram, tempo_end)
+                query_socket.SendTo(datagram, target_server)
 
                 ' A VB upper bound of 1400 allocates 1401 bytes for the reply.
                 datagram = New [Byte](1400) {}
-                Dim bytesRec As Integer = baba.ReceiveFrom(datagram, target_sever)
-                Dim bytsread As Integer = bytesRec
+                Dim bytes_read As Integer = query_socket.ReceiveFrom(datagram, target_server)
                 end_time = Now.Ticks
 
-                ' An upper bound of bytsread keeps bytsread + 1 elements. The one zero byte past
-                ' the reply becomes a backslash in the loop below.
-                ReDim Preserve datagram(bytsread)
-                baba.Close()
+                ' An upper bound of bytes_read keeps bytes_read + 1 elements. The one zero byte
+                ' past the reply becomes a backslash in the loop below.
+                ReDim Preserve datagram(bytes_read)
+                query_socket.Close()
 
 
                 Dim Ind As Integer = 0
@@ -490,7 +485,7 @@ list_read:
             Catch
                 ' Skips the failed server, closing its socket. If none remain, the search panel is
                 ' re-enabled.
-                If Not baba Is Nothing Then baba.Close()
+                If Not query_socket Is Nothing Then query_socket.Close()
                 server_array_position = server_array_position + 1
                 If server_array_position >= servers_array.Length Then
                     main_panel.Enabled = True
