@@ -89,7 +89,7 @@ Partial Public Class Form1
             Me.down_click.Visible = True
             Me.up_click.Visible = True
             Me.up_click.Enabled = False
-            Me.up_click.Image = CType(Me.arrows.Images.Item(1), System.Drawing.Bitmap)
+            Me.up_click.Image = Me.arrows.Images.Item(1)
             ReDim Me.combo_list_array(items_array.Length - 1)
             combo_list_array_topitem = 0
             items_array.CopyTo(Me.combo_list_array, 0)
@@ -123,9 +123,9 @@ Partial Public Class Form1
         End Try
 
 
-        Me.down_click.Image = CType(Me.arrows.Images.Item(2), System.Drawing.Bitmap)
+        Me.down_click.Image = Me.arrows.Images.Item(2)
         Me.down_click.Enabled = True
-        Me.up_click.Image = CType(Me.arrows.Images.Item(1), System.Drawing.Bitmap)
+        Me.up_click.Image = Me.arrows.Images.Item(1)
         Me.up_click.Enabled = False
 
         lookup_running = control_used

@@ -27,8 +27,7 @@ Partial Public Class Form1
             get_dialog_message()
             Exit Sub
         Else
-            Dim search_type As String = selected_search.Text
-            Select Case search_type
+            Select Case selected_search.Text
 
                 Case "Search Using Filters"
                     query_string = ""
@@ -126,10 +125,9 @@ Partial Public Class Form1
 
     End Sub
     Private Sub mb_button_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mb_button_1.Click
-        Dim reason As String = dialog_reason
         ' The reason decides the outcome. Input problems return to the main panel, startup
         ' failures exit, and a launch failure re-enables whichever panel was showing.
-        Select Case reason
+        Select Case dialog_reason
             Case "no_servers", "invalid_server_entered", "nuopm"
                 dialog_panel.Visible = False
                 main_panel.Enabled = True
@@ -157,8 +155,7 @@ Partial Public Class Form1
 
 
     Private Sub mb3_button_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mb3_button_1.Click
-        Dim dialog3_reason As String = dialog_reason
-        Select Case dialog3_reason
+        Select Case dialog_reason
             Case "gs"
                 Dim browse_url As String
                 browse_url = "http://toolsite.example/papers.htm#gslist"

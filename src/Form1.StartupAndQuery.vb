@@ -347,13 +347,13 @@ list_read:
                 ' position, and Split on "\" below treats all of these as field separators.
                 While Ind < datagram.Length
                     If datagram(Ind) = 0 Then
-                        buffer(Tind) = "&H5C"
+                        buffer(Tind) = &H5C
                         Tind = Tind + 1
                     ElseIf datagram(Ind) > 31 And datagram(Ind) < 127 Then
                         buffer(Tind) = datagram(Ind)
                         Tind = Tind + 1
                     Else
-                        buffer(Tind) = "&H5C"
+                        buffer(Tind) = &H5C
                         Tind = Tind + 1
                     End If
                     Ind = Ind + 1
