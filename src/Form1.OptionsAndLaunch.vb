@@ -297,10 +297,10 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub launch(ByVal ipp As String)
+    Private Sub launch(ByVal ipport As String)
 
-        Dim bf2_ip As String = Microsoft.VisualBasic.Left(ipp, InStr(ipp, ":") - 1)
-        Dim bf2_port As String = Microsoft.VisualBasic.Right(ipp, Len(ipp) - InStrRev(ipp, ":"))
+        Dim bf2_ip As String = Microsoft.VisualBasic.Left(ipport, InStr(ipport, ":") - 1)
+        Dim bf2_port As String = Microsoft.VisualBasic.Right(ipport, Len(ipport) - InStrRev(ipport, ":"))
         Dim bf2_serverpass As String = Me.server_password.Text
         Me.server_password.Text = ""
 

@@ -162,17 +162,17 @@ Partial Public Class Form1
                 Process.Start(browse_url)
 
             Case "update"
-                Dim wr As HttpWebRequest
-                Dim st As Object
-                Dim wrs As HttpWebResponse
-                wr = WebRequest.Create("http://www.serverscout.example//runchecks//latestversion.txt")
-                wr.KeepAlive = False
-                wrs = wr.GetResponse
-                st = New StreamReader(wrs.GetResponseStream(), System.Text.Encoding.Default)
+                Dim update_request As HttpWebRequest
+                Dim update_stream As Object
+                Dim update_response As HttpWebResponse
+                update_request = WebRequest.Create("http://www.serverscout.example//runchecks//latestversion.txt")
+                update_request.KeepAlive = False
+                update_response = update_request.GetResponse
+                update_stream = New StreamReader(update_response.GetResponseStream(), System.Text.Encoding.Default)
                 ' Only the first line of the downloaded file is used as the update link, and
                 ' nothing is opened unless get_web_link accepts it.
-                Dim update_link As Uri = get_web_link(st.readline)
-                wrs.Close()
+                Dim update_link As Uri = get_web_link(update_stream.readline)
+                update_response.Close()
                 If Not update_link Is Nothing Then
                     Process.Start(update_link.AbsoluteUri)
                 End If
