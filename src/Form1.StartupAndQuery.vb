@@ -16,7 +16,8 @@ Partial Public Class Form1
         End Get
         Set(ByVal Value As System.Drawing.Image)
             ' Any assigned image is redrawn into a fixed 403x465 24-bit bitmap matching the
-            ' ClientSize that Form1_Load sets. The getter returns that copy, not the original image.
+            ' ClientSize that Form1_Load sets. The getter returns that copy, not the original
+            ' image.
             renderBmp = New Bitmap(403, 465, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
             Dim g As Graphics
             g = Graphics.FromImage(renderBmp)
@@ -164,9 +165,10 @@ checks_done:
     Private Sub search_for_servers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         query_string = ""
         ' The leading space matters because this string is appended directly after "gslist.exe" in
-        ' get_masters. Chr(34) wraps the whole filter so it is passed as one argument. With the defaults
-        ' it becomes: -N battlefield2 -o 1 -f "((gamevariant = 'bf2') and (numplayers >=0) and
-        ' ((maxplayers - reservedslots - numplayers) >= 0))" when both counts are 0.
+        ' get_masters. Chr(34) wraps the whole filter so it is passed as one argument. With the
+        ' defaults it becomes: -N battlefield2 -o 1 -f "((gamevariant = 'bf2') and
+        ' (numplayers >=0) and ((maxplayers - reservedslots - numplayers) >= 0))" when both counts
+        ' are 0.
         query_string = " -N battlefield2 -o 1 -f " & Chr(34) & "("
 
         query_string = query_string & "(gamevariant = '" & selected_mod.Text & "')"
@@ -323,7 +325,8 @@ list_read:
                 datagram = New Byte() {92, 115, 116, 97, 116, 117, 115, 92}
 
                 ' Ticks are 100 ns units. Where ping_ms is set, dividing by 10000 gives
-                ' milliseconds, and the fraction is cut off: 523,400 ticks become 52.34 and then "52".
+                ' milliseconds, and the fraction is cut off: 523,400 ticks become 52.34 and then
+                ' "52".
                 begin_time = Now.Ticks
                 query_socket.SendTo(datagram, target_server)
 
